@@ -41,11 +41,11 @@ Partial Class About
         Me.LinkLabel1.LinkColor = System.Drawing.Color.Yellow
         Me.LinkLabel1.Location = New System.Drawing.Point(8, 163)
         Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(400, 16)
+        Me.LinkLabel1.Size = New System.Drawing.Size(400, 20)
         Me.LinkLabel1.TabIndex = 1
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "LinkLabel1"
-        Me.LinkLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LinkLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.LinkLabel1.VisitedLinkColor = System.Drawing.Color.White
         '
         'Label1

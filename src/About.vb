@@ -18,8 +18,13 @@ Public Class About
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' The shell opens the address in the user's default browser.
-        System.Diagnostics.Process.Start(MainForm.URL_HOME)
+        ' The shell opens the address in the user's default browser; on Unix xdg-open does, as
+        ' Mono's Process.Start cannot open a web address itself.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", MainForm.URL_HOME)
+        Else
+            System.Diagnostics.Process.Start(MainForm.URL_HOME)
+        End If
     End Sub
 
 End Class

@@ -13,9 +13,10 @@ Public Class CommandList
             Dim n As Integer
             maxColumns = 0
             For n = 0 To MainForm.arrayCommands.Length - 1
-                arrayCommand = MainForm.arrayCommands(n).Split(CChar(vbTab))
-                ' The division is floating point: 5 tab fields give 2.5, so maxColumns becomes
-                ' CInt(3.5) = 4 and the grid gets 3 command/action pairs.
+                arrayCommand = MainForm.arrayCommands(n).Replace(MainForm.formatBreak, vbTab).Split(CChar(vbTab))
+                ' Fields are counted as the rows below split them, formatBreak as a tab. The division
+                ' is floating point: 5 fields give 2.5, so maxColumns becomes CInt(3.5) = 4 and the
+                ' grid gets 3 command/action pairs.
                 If maxColumns < (arrayCommand.Length / 2) Then
                     maxColumns = CInt((arrayCommand.Length / 2) + 1)
                 End If

@@ -40,7 +40,7 @@ Public Class Options
         For tmpstrLoop = 0 To Me.dvSystemCommands.RowCount - 1
             ' Registry keys are built from the hidden column 2 as "sc<name>Enabled" and
             ' "sc<name>User". The value read from the file is the default when no key exists.
-            Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value = MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(tmpstrLoop).Cells(2).Value & "Enabled", Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value)
+            Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value = CBool(MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(tmpstrLoop).Cells(2).Value & "Enabled", Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value))
             Me.dvSystemCommands.Rows(tmpstrLoop).Cells(1).Value = MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(tmpstrLoop).Cells(2).Value & "User", Me.dvSystemCommands.Rows(tmpstrLoop).Cells(1).Value)
         Next
         ' The loop above assigns cell values, which raises CellValueChanged and sets SC_modified,
