@@ -50,6 +50,7 @@ Public Class CommandList
                 dvCommands.Rows.Add(rowString.Split(CChar(vbTab)))
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
