@@ -22,7 +22,7 @@ Public Class Options
         Me.CheckBoxIgnoreStartup.Checked = CBool(MainForm.GetReg("CheckBoxIgnoreStartup", False))
 
         '// populate the system commands table
-        Dim tmpstrLoop As Integer
+        Dim rowIndex As Integer
         MainForm.FileToArray(MainForm.ApplicationFolder & "\SystemCommands.DAT", arraySystemCommands2)
 
         '// remove byte order mark chars
@@ -31,17 +31,17 @@ Public Class Options
         arraySystemCommands2(0) = arraySystemCommands2(0).TrimStart("¿")
 
         Me.dvSystemCommands.RowCount = 0
-        For tmpstrLoop = 0 To arraySystemCommands2.Length - 1
+        For rowIndex = 0 To arraySystemCommands2.Length - 1
             ' Split fields fill the columns in grid order: enabled, voice phrases, system command,
             ' description.
-            Me.dvSystemCommands.Rows.Add(arraySystemCommands2(tmpstrLoop).Split("|"))
+            Me.dvSystemCommands.Rows.Add(arraySystemCommands2(rowIndex).Split("|"))
         Next
 
-        For tmpstrLoop = 0 To Me.dvSystemCommands.RowCount - 1
+        For rowIndex = 0 To Me.dvSystemCommands.RowCount - 1
             ' Registry keys are built from the hidden column 2 as "sc<name>Enabled" and
             ' "sc<name>User". The value read from the file is the default when no key exists.
-            Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value = CBool(MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(tmpstrLoop).Cells(2).Value & "Enabled", Me.dvSystemCommands.Rows(tmpstrLoop).Cells(0).Value))
-            Me.dvSystemCommands.Rows(tmpstrLoop).Cells(1).Value = MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(tmpstrLoop).Cells(2).Value & "User", Me.dvSystemCommands.Rows(tmpstrLoop).Cells(1).Value)
+            Me.dvSystemCommands.Rows(rowIndex).Cells(0).Value = CBool(MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(rowIndex).Cells(2).Value & "Enabled", Me.dvSystemCommands.Rows(rowIndex).Cells(0).Value))
+            Me.dvSystemCommands.Rows(rowIndex).Cells(1).Value = MainForm.GetReg("sc" & Me.dvSystemCommands.Rows(rowIndex).Cells(2).Value & "User", Me.dvSystemCommands.Rows(rowIndex).Cells(1).Value)
         Next
         ' The loop above assigns cell values, which raises CellValueChanged and sets SC_modified,
         ' so it is cleared here to mean the user edited the grid.
