@@ -23,18 +23,18 @@ Public Class Options
 
         '// populate the system commands table
         Dim rowIndex As Integer
-        MainForm.FileToArray(MainForm.ApplicationFolder & "\SystemCommands.DAT", arraySystemCommands2)
+        MainForm.FileToArray(MainForm.ApplicationFolder & "\SystemCommands.DAT", arraySystemCommands)
 
         '// remove byte order mark chars
-        arraySystemCommands2(0) = arraySystemCommands2(0).TrimStart("ï")
-        arraySystemCommands2(0) = arraySystemCommands2(0).TrimStart("»")
-        arraySystemCommands2(0) = arraySystemCommands2(0).TrimStart("¿")
+        arraySystemCommands(0) = arraySystemCommands(0).TrimStart("ï")
+        arraySystemCommands(0) = arraySystemCommands(0).TrimStart("»")
+        arraySystemCommands(0) = arraySystemCommands(0).TrimStart("¿")
 
         Me.dvSystemCommands.RowCount = 0
-        For rowIndex = 0 To arraySystemCommands2.Length - 1
+        For rowIndex = 0 To arraySystemCommands.Length - 1
             ' Split fields fill the columns in grid order: enabled, voice phrases, system command,
             ' description.
-            Me.dvSystemCommands.Rows.Add(arraySystemCommands2(rowIndex).Split("|"))
+            Me.dvSystemCommands.Rows.Add(arraySystemCommands(rowIndex).Split("|"))
         Next
 
         For rowIndex = 0 To Me.dvSystemCommands.RowCount - 1
@@ -99,7 +99,7 @@ Public Class Options
         End If
     End Sub
 
-    Dim arraySystemCommands2() As String
+    Dim arraySystemCommands() As String
     Dim SC_modified As Boolean = False
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
