@@ -1,6 +1,5 @@
 Public Class Options
 
-    Private f As Integer = 0
     Dim canceled As Boolean = False
 
     Public Sub New()
